@@ -39,7 +39,7 @@ Partial Class XtraTeldatec
         Me.XType = New DevExpress.XtraReports.UI.XRLabel()
         Me.XFrom = New DevExpress.XtraReports.UI.XRLabel()
         Me.XtraFrom = New DevExpress.XtraReports.UI.XRLabel()
-        Me.XrtraIndentNo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XtraDate = New DevExpress.XtraReports.UI.XRLabel()
         Me.XDate = New DevExpress.XtraReports.UI.XRLabel()
         Me.XTo = New DevExpress.XtraReports.UI.XRLabel()
         Me.XtraTo = New DevExpress.XtraReports.UI.XRLabel()
@@ -202,7 +202,7 @@ Partial Class XtraTeldatec
         '
         'XrTableCell1
         '
-        Me.XrTableCell1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XIndentNo, Me.XrLabel23, Me.XtraTo, Me.XTo, Me.XDate, Me.XrtraIndentNo, Me.XtraFrom, Me.XFrom, Me.XType, Me.XStore})
+        Me.XrTableCell1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XIndentNo, Me.XrLabel23, Me.XtraTo, Me.XTo, Me.XDate, Me.XtraDate, Me.XtraFrom, Me.XFrom, Me.XType, Me.XStore})
         Me.XrTableCell1.Location = New System.Drawing.Point(0, 0)
         Me.XrTableCell1.Name = "XrTableCell1"
         Me.XrTableCell1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
@@ -263,19 +263,19 @@ Partial Class XtraTeldatec
         Me.XtraFrom.Text = "From"
         Me.XtraFrom.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
-        'XrtraIndentNo
+        'XtraDate
         '
-        Me.XrtraIndentNo.Borders = DevExpress.XtraPrinting.BorderSide.None
-        Me.XrtraIndentNo.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.XrtraIndentNo.Location = New System.Drawing.Point(496, 117)
-        Me.XrtraIndentNo.Name = "XrtraIndentNo"
-        Me.XrtraIndentNo.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
-        Me.XrtraIndentNo.Size = New System.Drawing.Size(100, 25)
-        Me.XrtraIndentNo.StylePriority.UseBorders = False
-        Me.XrtraIndentNo.StylePriority.UseFont = False
-        Me.XrtraIndentNo.StylePriority.UseTextAlignment = False
-        Me.XrtraIndentNo.Text = "Date"
-        Me.XrtraIndentNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XtraDate.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XtraDate.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.XtraDate.Location = New System.Drawing.Point(496, 117)
+        Me.XtraDate.Name = "XtraDate"
+        Me.XtraDate.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XtraDate.Size = New System.Drawing.Size(100, 25)
+        Me.XtraDate.StylePriority.UseBorders = False
+        Me.XtraDate.StylePriority.UseFont = False
+        Me.XtraDate.StylePriority.UseTextAlignment = False
+        Me.XtraDate.Text = "Date"
+        Me.XtraDate.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'XDate
         '
@@ -581,7 +581,7 @@ Partial Class XtraTeldatec
     Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XtraFrom As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XFrom As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents XrtraIndentNo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XtraDate As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XTo As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XtraTo As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XIndentNo As DevExpress.XtraReports.UI.XRLabel
