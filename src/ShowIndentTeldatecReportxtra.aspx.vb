@@ -140,12 +140,12 @@ Partial Public Class ShowTeldatecXtraReport
 
             RIndent.XType.Text = Type
             RIndent.XIndentNo.Text = ": " & IndSeries & IndNumber
-            RIndent.XDate.Text = ": " & IndentHeaderNode.Attributes("IndentDate").Value.ToString
-            RIndent.XFrom.Text = ": " & IndentHeaderNode.Attributes("StoreName").Value.ToString
+            RIndent.XDate.Text = ": " & IndentHeaderNode.Attributes("IndentDate").Value
+            RIndent.XFrom.Text = ": " & IndentHeaderNode.Attributes("StoreName").Value
             If IndentHeaderNode.Attributes("WarehouseName").Value <> "" Then
-                RIndent.XTo.Text = ": " & IndentHeaderNode.Attributes("WarehouseName").Value.ToString
+                RIndent.XTo.Text = ": " & IndentHeaderNode.Attributes("WarehouseName").Value
             End If
-            RIndent.XRemarks.Text = ": " & IndentHeaderNode.Attributes("Remarks").Value.ToString
+            RIndent.XRemarks.Text = ": " & IndentHeaderNode.Attributes("Remarks").Value
 
             RIndent.DataSource = DS
             RIndent.DataMember = "Product"
@@ -164,7 +164,7 @@ Partial Public Class ShowTeldatecXtraReport
 
         Catch ex As Exception
             rptViewer.Visible = False
-            Response.Write(Helper.FormatErrorMessage(ex, ErrorMsgFormat.Html).ToString())
+            Response.Write(Helper.FormatErrorMessage(ex, ErrorMsgFormat.Html))
             Me.rptToolbar.Visible = False
             Me.Reporttoolbar1.Visible = False
 

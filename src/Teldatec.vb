@@ -142,14 +142,14 @@ Public Class Teldatec
                 ' Series and number are joined with no separator. For example, "IN" and 42 give ":
                 ' IN42".
                 .XIndentNo.Text = ": " & Print_TransactionSeries & Print_TransactionNumber
-                .XDate.Text = ": " & IndentHead.Attributes("IndentDate").Value.ToString()
-                .XFrom.Text = ": " & IndentHead.Attributes("StoreName").Value.ToString()
+                .XDate.Text = ": " & IndentHead.Attributes("IndentDate").Value
+                .XFrom.Text = ": " & IndentHead.Attributes("StoreName").Value
 
                 ' With no warehouse name, XTo keeps the text it already has.
                 If IndentHead.Attributes("WarehouseName").Value <> "" Then
-                    .XTo.Text = ": " & IndentHead.Attributes("WarehouseName").Value.ToString()
+                    .XTo.Text = ": " & IndentHead.Attributes("WarehouseName").Value
                 End If
-                .XRemarks.Text = ": " & IndentHead.Attributes("Remarks").Value.ToString()
+                .XRemarks.Text = ": " & IndentHead.Attributes("Remarks").Value
 
                 ' The report repeats its detail band once per row of the table named by
                 ' DataMember.
