@@ -139,8 +139,7 @@ Public Class Teldatec
             With indentReport
                 .XStore.Text = builder.ToString
                 .XType.Text = Type
-                ' Series and number are joined with no separator. For example, "IN" and 42 give ":
-                ' IN42".
+                ' Series and number are joined with no separator: "IN" and 42 give ": IN42".
                 .XIndentNo.Text = ": " & Print_TransactionSeries & Print_TransactionNumber
                 .XDate.Text = ": " & IndentHead.Attributes("IndentDate").Value
                 .XFrom.Text = ": " & IndentHead.Attributes("StoreName").Value
